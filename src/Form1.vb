@@ -129,7 +129,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button29_Click(sender As Object, e As EventArgs) Handles Button29.Click
-        Process.Start("https://downloads.example/file/f28/view")
+        Process.Start("https://downloads.example/file/f29/view")
     End Sub
 
     Private Sub Button30_Click(sender As Object, e As EventArgs) Handles Button30.Click
@@ -137,7 +137,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button31_Click(sender As Object, e As EventArgs) Handles Button31.Click
-        Process.Start("https://downloads.example/file/f30/view")
+        Process.Start("https://downloads.example/file/f31/view")
     End Sub
 
     Private Sub Button32_Click(sender As Object, e As EventArgs) Handles Button32.Click
